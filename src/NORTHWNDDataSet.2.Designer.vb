@@ -183,6 +183,15 @@ Partial Public Class NORTHWNDDataSet
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub CategoriesRowChangeEventHandler(ByVal sender As Object, ByVal e As CategoriesRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub CustomerCustomerDemoRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomerCustomerDemoRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+    Public Delegate Sub CustomerDemographicsRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomerDemographicsRowChangeEvent)
+    
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
