@@ -635,6 +635,7 @@ Partial Public Class NORTHWNDDataSet
             Me.columnFax = New Global.System.Data.DataColumn("Fax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFax)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCustomerID}, true))
+            Me.columnCompanyName.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -907,6 +908,8 @@ Partial Public Class NORTHWNDDataSet
             Me.columnEmployeeID.AutoIncrement = true
             Me.columnEmployeeID.AutoIncrementSeed = -1
             Me.columnEmployeeID.AutoIncrementStep = -1
+            Me.columnLastName.AllowDBNull = false
+            Me.columnFirstName.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

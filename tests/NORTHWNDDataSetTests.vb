@@ -159,6 +159,10 @@ Public Class NORTHWNDDataSetTests
                       c.IsPostalCodeNull(), c.IsCountryNull(), c.IsPhoneNull(), c.IsFaxNull()})
         Assert.Throws(Of StrongTypingException)(Function() c._Region)
         Assert.Throws(Of StrongTypingException)(Function() c.Fax)
+
+        Dim nameless = CType(ds.Customers.NewRow(), CustomersRow)
+        nameless.CustomerID = "ANATR"
+        Assert.Throws(Of NoNullAllowedException)(Sub() ds.Customers.Rows.Add(nameless))
     End Sub
 
     <Fact>
@@ -180,6 +184,8 @@ Public Class NORTHWNDDataSetTests
         Assert.Equal({e}, boss.GetChildRows("FK_Employees_Employees"))
         Assert.Same(boss, e.GetParentRow("FK_Employees_Employees"))
         Assert.Throws(Of StrongTypingException)(Function() boss.ReportsTo)
+        Assert.Throws(Of NoNullAllowedException)(Function() ds.Employees.Rows.Add(Nothing, Nothing, "Janet"))
+        Assert.Throws(Of NoNullAllowedException)(Function() ds.Employees.Rows.Add(Nothing, "Leverling"))
     End Sub
 
     <Fact>
